@@ -41,25 +41,25 @@ Partial Public Class project_DataDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Friend Sub InitVars()
-            Me.columncno = [MyBase].Columns("cno")
-            Me.columncname = [MyBase].Columns("cname")
-            Me.columncredithour = [MyBase].Columns("credithour")
-            Me.columntypeno = [MyBase].Columns("typeno")
-            Me.columnmajorno = [MyBase].Columns("majorno")
+            Me.columncno = MyBase.Columns("cno")
+            Me.columncname = MyBase.Columns("cname")
+            Me.columncredithour = MyBase.Columns("credithour")
+            Me.columntypeno = MyBase.Columns("typeno")
+            Me.columnmajorno = MyBase.Columns("majorno")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Private Sub InitClass()
             Me.columncno = New Global.System.Data.DataColumn("cno", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columncno)
+            MyBase.Columns.Add(Me.columncno)
             Me.columncname = New Global.System.Data.DataColumn("cname", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columncname)
+            MyBase.Columns.Add(Me.columncname)
             Me.columncredithour = New Global.System.Data.DataColumn("credithour", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columncredithour)
+            MyBase.Columns.Add(Me.columncredithour)
             Me.columntypeno = New Global.System.Data.DataColumn("typeno", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columntypeno)
+            MyBase.Columns.Add(Me.columntypeno)
             Me.columnmajorno = New Global.System.Data.DataColumn("majorno", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columnmajorno)
+            MyBase.Columns.Add(Me.columnmajorno)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columncno}, true))
             Me.columncno.AllowDBNull = false
             Me.columncno.Unique = true
@@ -269,16 +269,16 @@ Partial Public Class project_DataDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Friend Sub InitVars()
-            Me.columntypeno = [MyBase].Columns("typeno")
-            Me.columntypedescription = [MyBase].Columns("typedescription")
+            Me.columntypeno = MyBase.Columns("typeno")
+            Me.columntypedescription = MyBase.Columns("typedescription")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Private Sub InitClass()
             Me.columntypeno = New Global.System.Data.DataColumn("typeno", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columntypeno)
+            MyBase.Columns.Add(Me.columntypeno)
             Me.columntypedescription = New Global.System.Data.DataColumn("typedescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columntypedescription)
+            MyBase.Columns.Add(Me.columntypedescription)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntypeno}, true))
             Me.columntypeno.AllowDBNull = false
             Me.columntypeno.Unique = true
@@ -497,19 +497,19 @@ Partial Public Class project_DataDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Friend Sub InitVars()
-            Me.columndepno = [MyBase].Columns("depno")
-            Me.columndepname = [MyBase].Columns("depname")
-            Me.columncolleno = [MyBase].Columns("colleno")
+            Me.columndepno = MyBase.Columns("depno")
+            Me.columndepname = MyBase.Columns("depname")
+            Me.columncolleno = MyBase.Columns("colleno")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Private Sub InitClass()
             Me.columndepno = New Global.System.Data.DataColumn("depno", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columndepno)
+            MyBase.Columns.Add(Me.columndepno)
             Me.columndepname = New Global.System.Data.DataColumn("depname", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columndepname)
+            MyBase.Columns.Add(Me.columndepname)
             Me.columncolleno = New Global.System.Data.DataColumn("colleno", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            [MyBase].Columns.Add(Me.columncolleno)
+            MyBase.Columns.Add(Me.columncolleno)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columndepno}, true))
             Me.columndepno.AllowDBNull = false
             Me.columndepno.Unique = true

@@ -127,7 +127,7 @@ Namespace project_DataDataSetTableAdapters
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[regcuorses] SET [stdno] = @stdno, [cno] = @cno, [mark] = @mark, [s"& _ 
-                "emester] = @semester, [years] = @years WHERE (([stdno] = @Original_stdno) AND (("& _ 
+                "emester] = @semester, [years] = @years WHERE (([stdno] = @Original_stdno) AND ("& _ 
                 "(@IsNull_cno = 1 AND [cno] IS NULL) OR ([cno] = @Original_cno)) AND ((@IsNull_ma"& _ 
                 "rk = 1 AND [mark] IS NULL) OR ([mark] = @Original_mark)) AND ([semester] = @Orig"& _ 
                 "inal_semester) AND ([years] = @Original_years));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT"& _ 
