@@ -1,5 +1,4 @@
 ' DatabaseDataSet in memory: no database needed.
-Imports System.Xml.Serialization
 
 Public Class DatabaseDataSetTests
 

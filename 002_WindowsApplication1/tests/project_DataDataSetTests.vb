@@ -1,5 +1,4 @@
 ' project_DataDataSet in memory: no database needed.
-Imports System.Xml.Serialization
 
 Public Class project_DataDataSetTests
 
