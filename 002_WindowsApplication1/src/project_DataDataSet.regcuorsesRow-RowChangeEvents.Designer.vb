@@ -18,6 +18,16 @@ Partial Public Class project_DataDataSet
     
     Public Delegate Sub acadamic_situationRowChangeEventHandler(ByVal sender As Object, ByVal e As acadamic_situationRowChangeEvent)
     
+    Public Delegate Sub studentRowChangeEventHandler(ByVal sender As Object, ByVal e As studentRowChangeEvent)
+    
+    Public Delegate Sub financial_statusRowChangeEventHandler(ByVal sender As Object, ByVal e As financial_statusRowChangeEvent)
+    
+    Public Delegate Sub warningRowChangeEventHandler(ByVal sender As Object, ByVal e As warningRowChangeEvent)
+    
+    Public Delegate Sub majorRowChangeEventHandler(ByVal sender As Object, ByVal e As majorRowChangeEvent)
+    
+    Public Delegate Sub regcuorsesRowChangeEventHandler(ByVal sender As Object, ByVal e As regcuorsesRowChangeEvent)
+    
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Public Class regcuorsesRow
         Inherits Global.System.Data.DataRow
